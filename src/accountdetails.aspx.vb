@@ -99,6 +99,7 @@ Partial Class AccountDetails
 
 
                             uxClientAccountTitle.Text = accountdetailtable.Tables(0).Rows(0)("HeadName").ToString()
+                            uxClientAccountOpenDate.Text = ""
                             If (accountdetailtable.Tables(0).Rows(0)("AccountOpenDate").ToString() <> "") Then
                                 uxClientAccountOpenDate.Text = DateTime.Parse(accountdetailtable.Tables(0).Rows(0)("AccountOpenDate")).ToString("dd-MMM-yyyy")
                             End If
@@ -119,6 +120,7 @@ Partial Class AccountDetails
                             Else
                                 uxlblDOB.Text = "Date Of Birth:"
                             End If
+                            uxDateOfBirth.Text = ""
                             If (accountdetailtable.Tables(0).Rows(0)("DateofBirth").ToString() <> "") Then
                                 uxDateOfBirth.Text = DateTime.Parse(accountdetailtable.Tables(0).Rows(0)("DateofBirth")).ToString("dd-MMM-yyyy")
                             End If
@@ -151,6 +153,7 @@ Partial Class AccountDetails
                             Dim UnappliedAmount As DataSet
                             If (flg = 1) Then
                                 Dim obj As New WsHelpDesk.Proxy.ClientClient
+                                uxInwardClearingAmount.Text = " 0.00"
                                 UnappliedAmount = obj.GetInwordClearingAmount(CType(ViewState("accountId"), Integer), CType(SessionHelper.SelectedAccountOrgElementId, Integer), 0)
                                 If Not UnappliedAmount Is Nothing AndAlso UnappliedAmount.Tables.Count > 0 AndAlso UnappliedAmount.Tables(0).Rows.Count > 0 Then
                                     uxInwardClearingAmount.Text = UnappliedAmount.Tables(0).Rows(0)("uncleared amount").ToString()
@@ -166,6 +169,7 @@ Partial Class AccountDetails
                             uxOtherDetails.Visible = False
                             uxLnAccDetailPnl.Visible = False
                             uxFDAccDetailPnl.Visible = False
+                            uxRDAccDetailPnl.Visible = False
                             If AccountTypeCode = 81 Then
                                 'Loan Account
                                 If accountdetailtable.Tables.Count > 0 Then
