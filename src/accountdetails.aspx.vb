@@ -130,15 +130,11 @@ Partial Class AccountDetails
 
 
                             If accountdetailtable.Tables.Count > 0 Then
-                                If accountdetailtable.Tables(1).Rows.Count > 0 Then
-                                    Session("Joint") = accountdetailtable.Tables(1)
-                                End If
+                                Session("Joint") = accountdetailtable.Tables(1)
 
                             End If
                             If accountdetailtable.Tables.Count > 0 Then
-                                If accountdetailtable.Tables(2).Rows.Count > 0 Then
-                                    Session("Nominee") = accountdetailtable.Tables(2)
-                                End If
+                                Session("Nominee") = accountdetailtable.Tables(2)
 
                             End If
 
@@ -179,9 +175,7 @@ Partial Class AccountDetails
                                 End If
                                 'Repayment Schedule
                                 If accountdetailtable.Tables.Count = 5 Then
-                                    If accountdetailtable.Tables(4).Rows.Count > 0 Then
-                                        Session.Add("Repayment", accountdetailtable.Tables(4))
-                                    End If
+                                    Session.Add("Repayment", accountdetailtable.Tables(4))
                                 End If
                             End If
                             If AccountTypeCode = 75 Then
@@ -231,14 +225,14 @@ Partial Class AccountDetails
         BindAccountGrid()
         checked_changed()
     End Sub
-    Protected Sub uxJointDetailLink_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles uxJointDetailLink.Load
+    Protected Sub uxJointDetailLink_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles uxJointDetailLink.PreRender
         If (Me.ViewState.Item("accountId") <> Nothing) Then
             uxJointDetailLink.Attributes.Add("onclick", String.Format("javascript:openmodaldialog('{0}',{1});return false;", "JointDetails.aspx?accountid=", Me.ViewState.Item("accountId").ToString()))
         End If
 
     End Sub
 
-    Protected Sub uxNomineeDetailsLink_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles uxNomineeDetailsLink.Load
+    Protected Sub uxNomineeDetailsLink_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles uxNomineeDetailsLink.PreRender
         If (Me.ViewState.Item("accountId") <> Nothing) Then
             uxNomineeDetailsLink.Attributes.Add("onclick", String.Format("javascript:openmodaldialog('{0}',{1});return false;", "NomineeDetails.aspx?accountid=", Me.ViewState.Item("accountId").ToString()))
         End If
@@ -331,14 +325,14 @@ Partial Class AccountDetails
         End If
     End Sub
 
-    Private Sub uxLnChart_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles uxLnChart.Load
+    Private Sub uxLnChart_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles uxLnChart.PreRender
         If (Me.ViewState.Item("accountId") <> Nothing) Then
             uxLnChart.Attributes.Add("onclick", String.Format("javascript:openmodaldialog('{0}',{1});return false;", "RepaymentSchedule.aspx?accountid=", Me.ViewState.Item("accountId").ToString()))
         End If
     End Sub
 
     ' Capture Inward Clearing Amount from client void 
-    Private Sub uxInwardClearingAmountLink_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles uxInwardClearingAmountLink.Load
+    Private Sub uxInwardClearingAmountLink_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles uxInwardClearingAmountLink.PreRender
         Try
             If (Me.ViewState.Item("accountId") <> Nothing) Then
                 uxInwardClearingAmountLink.Attributes.Add("onclick", String.Format("javascript:openmodaldialog('{0}',{1});return false;", "x_TransactionOtherDetails.aspx?id=" & Me.ViewState("accountId").ToString() & "&OrgelementId=", SessionHelper.SelectedAccountOrgElementId))

@@ -3,7 +3,7 @@
 ' page 1: 1001 savings (Cr, joint holders, nominee), 1002 current of a company (Dr),
 '         1003 savings (zero), 1004 loan, 1005 fixed deposit;
 ' page 2: 1006 recurring deposit, 1007 savings (no balance, no dates), 1008 current.
-Public Class AccountDetailsTests
+Partial Public Class AccountDetailsTests
     Implements IClassFixture(Of Site)
 
     Private ReadOnly site As Site

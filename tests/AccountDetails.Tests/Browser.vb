@@ -54,6 +54,15 @@ Public Class Browser
         Return PostBack("ctl00$CPH_HelpDesk$" & control)
     End Function
 
+    ' Clicks a link that opens a dialog page (openmodaldialog(url, id)): the dialog's HTML.
+    Public Function Dialog(link As String) As String
+        Dim onclick As String = WebUtility.HtmlDecode(Regex.Match(Html, $"id=""ctl00_CPH_HelpDesk_{link}"" onclick=""([^""]*)""").Groups(1).Value)
+        Dim opened As Match = Regex.Match(onclick, "openmodaldialog\('([^']*)',([^)]*)\)")
+        Dim response As HttpResponseMessage = client.GetAsync(opened.Groups(1).Value & opened.Groups(2).Value).Result
+        Assert.Equal(HttpStatusCode.OK, response.StatusCode)
+        Return response.Content.ReadAsStringAsync().Result
+    End Function
+
     ' The text of a control of the page, or Nothing where it is not rendered.
     Public Function Text(control As String) As String
         Dim found As Match = Regex.Match(Html, $"id=""ctl00_CPH_HelpDesk_{control}""[^>]*>([^<]*)<")

@@ -1,0 +1,15 @@
+<%@ Page Inherits="RepaymentSchedule" AutoEventWireup="false" Theme="bank_theme1" %>
+<!DOCTYPE html>
+<html>
+<head runat="server">
+    <title>Repayment Schedule</title>
+</head>
+<body>
+    <form id="RepaymentScheduleForm" runat="server">
+        <fieldset>
+            <legend>Repayment Schedule</legend>
+            <asp:GridView ID="uxDetailsGV" runat="server" Width="100%" EmptyDataText="No repayment schedule." />
+        </fieldset>
+    </form>
+</body>
+</html>
