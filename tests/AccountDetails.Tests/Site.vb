@@ -51,8 +51,9 @@ Public Class Site
     End Function
 
     Public Overridable Sub Dispose() Implements IDisposable.Dispose
-        host.Kill(True)
-        host.WaitForExit()
+        ' TERM, as Ctrl-C: start.sh stops nginx and the Mono server and removes its files
+        Process.Start("kill", host.Id.ToString()).WaitForExit()
+        If Not host.WaitForExit(10000) Then host.Kill(True)
     End Sub
 
 End Class
