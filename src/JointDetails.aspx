@@ -1,4 +1,4 @@
-<%@ Page Inherits="JointDetails" AutoEventWireup="false" Theme="bank_theme1" %>
+<%@ Page Inherits="SessionDetails" SessionKey="Joint" AutoEventWireup="false" Theme="bank_theme1" %>
 <!DOCTYPE html>
 <html>
 <head runat="server">

@@ -1,4 +1,4 @@
-<%@ Page Inherits="NomineeDetails" AutoEventWireup="false" Theme="bank_theme1" %>
+<%@ Page Inherits="SessionDetails" SessionKey="Nominee" AutoEventWireup="false" Theme="bank_theme1" %>
 <!DOCTYPE html>
 <html>
 <head runat="server">

@@ -1,4 +1,4 @@
-<%@ Page Inherits="RepaymentSchedule" AutoEventWireup="false" Theme="bank_theme1" %>
+<%@ Page Inherits="SessionDetails" SessionKey="Repayment" AutoEventWireup="false" Theme="bank_theme1" %>
 <!DOCTYPE html>
 <html>
 <head runat="server">
