@@ -67,6 +67,7 @@ Partial Class AccountDetails
                     accountdetailtable = accountDetails.GetAccountDetails(OrgElementId, CType(AccountId.Value, Integer))
                     accountDetails.Close()
                     Me.ViewState.Add("accountId", AccountId.Value)
+                    Me.ViewState.Add("orgElementId", OrgElementId)
                     If accountdetailtable.Tables.Count > 0 Then
                         If accountdetailtable.Tables(0).Rows.Count > 0 Then
                             Dim AccountTypeCode As Integer = CType(accountdetailtable.Tables(0).Rows(0)("AccountTypeCode").ToString(), Integer)
@@ -80,7 +81,7 @@ Partial Class AccountDetails
                                     uxClientBalance.Text = Decimal.Parse(accountdetailtable.Tables(0).Rows(0)("Balance")).ToString("#0.00")
                                 End If
                             Else
-                                uxClientBalance.Text = "#0.00"
+                                uxClientBalance.Text = "0.00"
                             End If
 
                             If Not String.IsNullOrEmpty(accountdetailtable.Tables(0).Rows(0)("WithdrawableBalance").ToString()) Then
@@ -93,7 +94,7 @@ Partial Class AccountDetails
                                 End If
 
                             Else
-                                uxClientWBalance.Text = "#0.00"
+                                uxClientWBalance.Text = "0.00"
                             End If
 
 
@@ -143,6 +144,7 @@ Partial Class AccountDetails
                             Dim flg As Integer = 0
                             Dim InwordClrg As DataSet
                             InwordClrg = Myproxy.getFeature("UNDER_CLEARING_INWARD_DETAIL")
+                            Myproxy.Close()
                             If Not InwordClrg Is Nothing AndAlso InwordClrg.Tables.Count > 0 AndAlso InwordClrg.Tables(0).Rows.Count > 0 Then
                                 flg = CType(InwordClrg.Tables(0).Rows(0)(0).ToString(), Integer)
                             End If
@@ -150,7 +152,8 @@ Partial Class AccountDetails
                             If (flg = 1) Then
                                 Dim obj As New WsHelpDesk.Proxy.ClientClient
                                 uxInwardClearingAmount.Text = " 0.00"
-                                UnappliedAmount = obj.GetInwordClearingAmount(CType(ViewState("accountId"), Integer), CType(SessionHelper.SelectedAccountOrgElementId, Integer), 0)
+                                UnappliedAmount = obj.GetInwordClearingAmount(CType(ViewState("accountId"), Integer), OrgElementId, 0)
+                                obj.Close()
                                 If Not UnappliedAmount Is Nothing AndAlso UnappliedAmount.Tables.Count > 0 AndAlso UnappliedAmount.Tables(0).Rows.Count > 0 Then
                                     uxInwardClearingAmount.Text = UnappliedAmount.Tables(0).Rows(0)("uncleared amount").ToString()
                                 End If
@@ -213,6 +216,7 @@ Partial Class AccountDetails
         Dim accountTable As DataSet
         Dim myproxy As New WsHelpDesk.Proxy.AuthenticationClient
         accountTable = myproxy.GetHdAccountsAndMenus(SessionHelper.User.UserId, CType(Session("ParentLoginId"), Integer))
+        myproxy.Close()
         uxaccountdetailsGV.DataSource = accountTable.Tables("Account")
         uxaccountdetailsGV.DataBind()
         Dim RadioButton As RadioButton = CType(uxaccountdetailsGV.Rows(0).Cells(0).FindControl("uxselectrdo"), RadioButton)
@@ -246,6 +250,7 @@ Partial Class AccountDetails
 
         If (lnkbtn.Text = "Show Balance") Then
             EllipseBalance = CType(uxaccountdetailsGV.Rows(e.NewEditIndex).FindControl("hdBalance"), HiddenField).Value
+            If EllipseBalance = "" Then EllipseBalance = "0"
             lnkbtn.Text = Math.Abs(CDec(EllipseBalance)).ToString("F2") + IIf(EllipseBalance > 0, " Cr ", " Dr ")
             lnkbtn.ForeColor = Drawing.Color.Navy
             CType(uxaccountdetailsGV.Rows(e.NewEditIndex).FindControl("uxHideBalance"), LinkButton).Visible = True
@@ -335,7 +340,7 @@ Partial Class AccountDetails
     Private Sub uxInwardClearingAmountLink_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles uxInwardClearingAmountLink.PreRender
         Try
             If (Me.ViewState.Item("accountId") <> Nothing) Then
-                uxInwardClearingAmountLink.Attributes.Add("onclick", String.Format("javascript:openmodaldialog('{0}',{1});return false;", "x_TransactionOtherDetails.aspx?id=" & Me.ViewState("accountId").ToString() & "&OrgelementId=", SessionHelper.SelectedAccountOrgElementId))
+                uxInwardClearingAmountLink.Attributes.Add("onclick", String.Format("javascript:openmodaldialog('{0}',{1});return false;", "x_TransactionOtherDetails.aspx?id=" & Me.ViewState("accountId").ToString() & "&OrgelementId=", Me.ViewState("orgElementId")))
             End If
         Catch ex As Exception
             UserControls.MessageBox.Show(ex.Message)

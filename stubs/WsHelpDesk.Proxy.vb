@@ -98,6 +98,9 @@ Namespace WsHelpDesk.Proxy
             Return result
         End Function
 
+        Public Sub Close()
+        End Sub
+
     End Class
 
 End Namespace

@@ -105,7 +105,7 @@ Partial Public Class AccountDetailsTests
     End Sub
 
     <Fact>
-    Public Sub AnAccountAndOrgElementGivenInTheAddressShowTheAmountUnderInwardClearing()
+    Public Sub TheAmountUnderInwardClearingIsTheSelectedAccountsAtItsOwnOrgElement()
         Dim page = site.NewBrowser().Open("AccountDetails.aspx?aid=1001&oid=11")
         Assert.Equal("1500.00", page.Text("uxInwardClearingAmount"))
         Assert.Contains("x_TransactionOtherDetails.aspx?id=1001&amp;OrgelementId=&#39;,11)", page.Html)
@@ -114,6 +114,11 @@ Partial Public Class AccountDetailsTests
         ' an account with nothing under clearing at that org element
         page.SelectRow(2)
         Assert.Equal("0.00", page.Text("uxInwardClearingAmount"))
+
+        ' the selected account's amount and link are at its own org element, not the one given
+        page = site.NewBrowser().Open("AccountDetails.aspx?aid=1003&oid=12")
+        Assert.Equal("1500.00", page.Text("uxInwardClearingAmount"))
+        Assert.Contains("x_TransactionOtherDetails.aspx?id=1001&amp;OrgelementId=&#39;,11)", page.Html)
     End Sub
 
     <Fact>
@@ -136,8 +141,10 @@ Partial Public Class AccountDetailsTests
         Assert.Equal("0.00", page.Text("uxClientBalance"))
         Assert.Equal("0.00", page.Text("uxClientWBalance"))
         page.Page(2).SelectRow(1)
-        Assert.Equal("#0.00", page.Text("uxClientBalance"))
-        Assert.Equal("#0.00", page.Text("uxClientWBalance"))
+        Assert.Equal("0.00", page.Text("uxClientBalance"))
+        Assert.Equal("0.00", page.Text("uxClientWBalance"))
+        page.RowBalance(1)
+        Assert.Equal("0.00 Dr", page.Text("uxaccountdetailsGV_ctl03_uxShowBalance_1"))
     End Sub
 
     <Fact>
