@@ -229,14 +229,14 @@ Partial Class AccountDetails
         BindAccountGrid()
         checked_changed()
     End Sub
-    Protected Sub uxJointDetailLink_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles uxJointDetailLink.PreRender
+    Protected Sub uxJointDetailLink_PreRender(ByVal sender As Object, ByVal e As System.EventArgs) Handles uxJointDetailLink.PreRender
         If (Me.ViewState.Item("accountId") <> Nothing) Then
             uxJointDetailLink.Attributes.Add("onclick", String.Format("javascript:openmodaldialog('{0}',{1});return false;", "JointDetails.aspx?accountid=", Me.ViewState.Item("accountId").ToString()))
         End If
 
     End Sub
 
-    Protected Sub uxNomineeDetailsLink_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles uxNomineeDetailsLink.PreRender
+    Protected Sub uxNomineeDetailsLink_PreRender(ByVal sender As Object, ByVal e As System.EventArgs) Handles uxNomineeDetailsLink.PreRender
         If (Me.ViewState.Item("accountId") <> Nothing) Then
             uxNomineeDetailsLink.Attributes.Add("onclick", String.Format("javascript:openmodaldialog('{0}',{1});return false;", "NomineeDetails.aspx?accountid=", Me.ViewState.Item("accountId").ToString()))
         End If
@@ -330,14 +330,14 @@ Partial Class AccountDetails
         End If
     End Sub
 
-    Private Sub uxLnChart_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles uxLnChart.PreRender
+    Private Sub uxLnChart_PreRender(ByVal sender As Object, ByVal e As System.EventArgs) Handles uxLnChart.PreRender
         If (Me.ViewState.Item("accountId") <> Nothing) Then
             uxLnChart.Attributes.Add("onclick", String.Format("javascript:openmodaldialog('{0}',{1});return false;", "RepaymentSchedule.aspx?accountid=", Me.ViewState.Item("accountId").ToString()))
         End If
     End Sub
 
     ' Capture Inward Clearing Amount from client void 
-    Private Sub uxInwardClearingAmountLink_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles uxInwardClearingAmountLink.PreRender
+    Private Sub uxInwardClearingAmountLink_PreRender(ByVal sender As Object, ByVal e As System.EventArgs) Handles uxInwardClearingAmountLink.PreRender
         Try
             If (Me.ViewState.Item("accountId") <> Nothing) Then
                 uxInwardClearingAmountLink.Attributes.Add("onclick", String.Format("javascript:openmodaldialog('{0}',{1});return false;", "x_TransactionOtherDetails.aspx?id=" & Me.ViewState("accountId").ToString() & "&OrgelementId=", Me.ViewState("orgElementId")))
