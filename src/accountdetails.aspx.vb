@@ -16,7 +16,6 @@ Partial Class AccountDetails
                 BindAccountGrid()
 
                 ' Binding of the account Id from the session 
-                Dim MyData As New DataSet
 
                 If Not Request("aid") Is Nothing Then
                     If Not Request("oid") Is Nothing Then
@@ -59,7 +58,7 @@ Partial Class AccountDetails
             For rowindex As Integer = 0 To uxaccountdetailsGV.Rows.Count - 1
                 Dim RadioButton As RadioButton = CType(uxaccountdetailsGV.Rows(rowindex).Cells(0).FindControl("uxselectrdo"), RadioButton)
                 Dim AccountId As HiddenField = CType(uxaccountdetailsGV.Rows(rowindex).Cells(0).FindControl("hidgridaccountId"), HiddenField)
-                Dim OrgElementId As Integer = Convert.ToInt64((Convert.ToInt32(uxaccountdetailsGV.DataKeys(rowindex).Values("OrgElementId"))))
+                Dim OrgElementId As Integer = Convert.ToInt32(uxaccountdetailsGV.DataKeys(rowindex).Values("OrgElementId"))
 
 
                 If (RadioButton.Checked = True) Then

@@ -625,7 +625,6 @@ Public Class accountdetails_aspx
         Dim __ctrl20 As Label
         Dim __ctrl21 As HtmlGenericControl
         Dim __ctrl22 As LinkButton
-        Dim __ctrl23 As Label
         Dim __ctrl24 As LinkButton
         Dim __ctrl25 As HtmlGenericControl
         Dim __ctrl26 As LinkButton
